@@ -1,0 +1,69 @@
+' The forms share their default instances, the working folder and the registry, so the tests
+' run one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+Public Class DiskRepairTests
+    Private Const PolicyKey As String = "SYSTEM\CurrentControlSet\Control\StorageDevicePolicies"
+
+    ' Mono's registry starts empty; give it the Control key that Windows always has.
+    Shared Sub New()
+        Dim store As String = Path.Combine(Path.GetTempPath(), "DiskRepairTests-" & Guid.NewGuid().ToString())
+        Directory.CreateDirectory(Path.Combine(store, "LocalMachine", "system", "currentcontrolset", "control"))
+        Environment.SetEnvironmentVariable("MONO_REGISTRY_PATH", store)
+    End Sub
+
+    Public Sub New()
+        Environment.CurrentDirectory = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString())).FullName
+        Registry.LocalMachine.DeleteSubKeyTree(PolicyKey, False)
+    End Sub
+
+    Private Class MainFormApplication
+        Inherits Disk_Repair.My.MyApplication
+        Public Function CreateMainForm() As Form
+            OnCreateMainForm()
+            Return MainForm
+        End Function
+    End Class
+
+    ''' <summary>Runs the action, answering each CustomMsg it shows; returns each box's title and message.</summary>
+    Private Shared Function Answering(ByVal pressOK As Boolean, ByVal action As Action) As List(Of String)
+        Dim shown As New List(Of String)
+        Using ticker As New Timer With {.Interval = 200}
+            AddHandler ticker.Tick,
+                Sub()
+                    For Each msg As CustomMsg In Application.OpenForms.OfType(Of CustomMsg)().Where(Function(f) f.Visible).ToList()
+                        shown.Add(msg.Text & "|" & msg.lblMessage.Text)
+                        If pressOK Then msg.btnOK2.PerformClick() Else msg.btnCancel.PerformClick()
+                    Next
+                End Sub
+            ticker.Start()
+            action()
+        End Using
+        Return shown
+    End Function
+
+    Private Shared Sub WaitForWorker(ByVal dlg As DlgRepair)
+        Dim deadline As Date = Date.Now.AddSeconds(60)
+        Do While dlg.bgWorkerDiskRepair.IsBusy AndAlso Date.Now < deadline
+            Application.DoEvents()
+            Threading.Thread.Sleep(50)
+        Loop
+        Application.DoEvents()
+    End Sub
+
+    <Fact>
+    Public Sub MainWindowHasTheOptionAndBothButtons_AndCancelOpensNothing()
+        Dim main As Form = New MainFormApplication().CreateMainForm()
+        main.Show()
+        Dim texts = main.Controls.Cast(Of Control)().Select(Function(c) c.Text).ToList()
+        Assert.IsType(Of frmMain)(main)
+        Assert.Contains(main.Controls.OfType(Of CheckBox)(), Function(c) c.Name = "chkregedit")
+        Assert.Contains("Test Device", texts)
+        Assert.Contains("Repair Device", texts)
+
+        Dim shown = Answering(False, Sub() DirectCast(main, frmMain).btnTestDevice.PerformClick())
+        Assert.Single(shown)
+        Assert.False(File.Exists("c:\GarroViaTemp\part.txt"))
+        main.Close()
+    End Sub
+End Class
