@@ -30,20 +30,14 @@ Public Class DlgRepair
         InitializeComponent()
         _SelectedDiskNumber = SelectedDiskNr
         _TestDevice = TestDevice
-        ' In test mode nothing is scheduled here; only a repair writes the script and starts the
-        ' worker, as soon as the dialog is constructed.
-        If TestDevice = True Then
-
-            Else
-            ' ReportProgress throws unless WorkerReportsProgress is set, and CreateShellScript
-            ' reports progress straight away.
-            bgWorkerDiskRepair.WorkerSupportsCancellation = True
-            bgWorkerDiskRepair.WorkerReportsProgress = True
-            ' ProgressChanged marshals through Me.Invoke, which needs a window handle, and
-            ' progress is reported here in the constructor before the form is ever shown.
-            Me.CreateHandle()
-            CreateShellScript()
-        End If
+        ' ReportProgress throws unless WorkerReportsProgress is set, and CreateShellScript
+        ' reports progress straight away.
+        bgWorkerDiskRepair.WorkerSupportsCancellation = True
+        bgWorkerDiskRepair.WorkerReportsProgress = True
+        ' ProgressChanged marshals through Me.Invoke, which needs a window handle, and
+        ' progress is reported here in the constructor before the form is ever shown.
+        Me.CreateHandle()
+        CreateShellScript()
     End Sub
     ''' <summary>
     ''' Create a script file containing commands for diskpart
