@@ -42,6 +42,13 @@ Public Class DiskRepairTests
         Return shown
     End Function
 
+    ''' <summary>The program's default main form on this thread, which DlgRepair reads and sets.</summary>
+    Private Shared ReadOnly Property MainForm As frmMain
+        Get
+            Return Disk_Repair.My.MyProject.Forms.frmMain
+        End Get
+    End Property
+
     Private Shared Sub WaitForWorker(ByVal dlg As DlgRepair)
         Dim deadline As Date = Date.Now.AddSeconds(60)
         Do While dlg.bgWorkerDiskRepair.IsBusy AndAlso Date.Now < deadline
@@ -65,5 +72,54 @@ Public Class DiskRepairTests
         Assert.Single(shown)
         Assert.False(File.Exists("c:\GarroViaTemp\part.txt"))
         main.Close()
+    End Sub
+
+    <Fact>
+    Public Sub RepairOfDisk1Succeeds_AndTheTickedOptionClearsWriteProtect()
+        MainForm._TestPassed = False
+        MainForm.chkregedit.Checked = True
+        Dim dlg As New DlgRepair("1", False)
+        WaitForWorker(dlg)
+        Assert.Equal("Disk Repair Succeeded!", dlg.lblMessage.Text)
+        Assert.True(MainForm._TestPassed)
+        Dim script As String() = File.ReadAllLines("c:\GarroViaTemp\part.txt")
+        Assert.Equal("select disk 1", script(0))
+        Assert.Contains("active", script)
+        Assert.Contains(File.ReadAllLines("Y:\Test_File.txt"), Function(line) line.StartsWith("Thank you"))
+        Assert.Equal(0, Registry.LocalMachine.OpenSubKey(PolicyKey).GetValue("WriteProtect"))
+        dlg.Close()
+    End Sub
+
+    <Fact>
+    Public Sub CompatibilityTestSucceeds_UntickedWritesNoRegistry_AndClosingRemovesTheScripts()
+        MainForm.chkregedit.Checked = False
+        Dim dlg As New DlgRepair("2", True)
+        WaitForWorker(dlg)
+        Assert.Equal("Compatibility Test Succeeded!", dlg.lblMessage.Text)
+        Assert.True(File.Exists("c:\GarroViaTemp\part_Test.txt"))
+        Assert.DoesNotContain("active", File.ReadAllLines("c:\GarroViaTemp\part.txt"))
+        Assert.Null(Registry.LocalMachine.OpenSubKey(PolicyKey))
+        dlg.Close()
+        Assert.False(File.Exists("c:\GarroViaTemp\part.txt"))
+        Assert.False(File.Exists("c:\GarroViaTemp\part_Test.txt"))
+    End Sub
+
+    <Fact>
+    Public Sub DiskNumberThatIsNotANumber_SaysNoDiskSelected_AndClosesTheDialog()
+        Dim dlg As DlgRepair = Nothing
+        Dim shown = Answering(True, Sub() dlg = New DlgRepair("Disk No", True))
+        Assert.Equal({" Error Code: MS-201|No Disk Selected."}, shown)
+        Assert.True(dlg.IsDisposed)
+        Assert.False(File.Exists("c:\GarroViaTemp\part.txt"))
+    End Sub
+
+    <Fact>
+    Public Sub MessageBoxOKSetsOKSelected_AndCancelClearsIt()
+        Using msg As New CustomMsg
+            Answering(True, Sub() msg.ShowDialog())
+            Assert.True(msg.OKSelected)
+            Answering(False, Sub() msg.ShowDialog())
+            Assert.False(msg.OKSelected)
+        End Using
     End Sub
 End Class
