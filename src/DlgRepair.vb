@@ -247,10 +247,12 @@ Public Class DlgRepair
             Threading.Thread.Sleep(1200)
             bgWorkerDiskRepair.ReportProgress(80)
             'Run diskpart with the script in "c:\GarroViaTemp"
-            Shell("diskpart /s c:\GarroViaTemp\part.txt", AppWinStyle.Hide, True)
-            
-            ' The Shell call above waits for diskpart to exit. This extra fixed pause comes before
-            ' Y: is touched.
+            Dim diskpart As Process = Process.Start(New ProcessStartInfo("diskpart", "/s ""c:\GarroViaTemp\part.txt""") With {.UseShellExecute = False, .CreateNoWindow = True})
+            diskpart.WaitForExit()
+            ' diskpart stops at the first command that fails, such as a letter Y that another volume
+            ' holds. Y: is then not this disk, so no test file is written and the timer ends in failure.
+            If diskpart.ExitCode <> 0 Then Exit Sub
+            ' This extra fixed pause after diskpart has exited comes before Y: is touched.
             Threading.Thread.Sleep(8000)
             ''Test here if file can be copied.
             Try

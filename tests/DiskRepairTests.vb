@@ -88,6 +88,14 @@ Public Class DiskRepairTests
         Assert.Contains(File.ReadAllLines("Y:\Test_File.txt"), Function(line) line.StartsWith("Thank you"))
         Assert.Equal(0, Registry.LocalMachine.OpenSubKey(PolicyKey).GetValue("WriteProtect"))
         dlg.Close()
+
+        ' Disk 1 keeps letter Y, so diskpart fails on disk 2 and Y: is not disk 2.
+        MainForm._TestPassed = False
+        Dim second As New DlgRepair("2", False)
+        WaitForWorker(second)
+        Assert.NotEqual("Disk Repair Succeeded!", second.lblMessage.Text)
+        Assert.False(MainForm._TestPassed)
+        second.Close()
     End Sub
 
     <Fact>
