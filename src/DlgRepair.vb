@@ -294,15 +294,19 @@ Public Class DlgRepair
 
             End Try
         Catch ex As Exception
-            lblMessage.Text = "Compatibility Test Failed!"
-            imgSucceeded.Visible = True
-            imgSucceeded.BackgroundImage = My.Resources.Delete
-            lblNote.Text = "Your Device Is NOT Compatible for Repair."
-            bgWorkerDiskRepair.CancelAsync()
-            CustomMsg.btnCancel.Visible = False
-            CustomMsg.CustomMessage = "Error Occured On Repair. " & vbCrLf & ex.Message
-            CustomMsg.CustomText = " Error Code: MS-204"
-            CustomMsg.ShowDialog()
+            ' This runs on the worker thread, so the controls and the message box are reached
+            ' through the dialog's own thread.
+            Me.Invoke(CType(Sub()
+                                lblMessage.Text = "Compatibility Test Failed!"
+                                imgSucceeded.Visible = True
+                                imgSucceeded.BackgroundImage = My.Resources.Delete
+                                lblNote.Text = "Your Device Is NOT Compatible for Repair."
+                                bgWorkerDiskRepair.CancelAsync()
+                                CustomMsg.btnCancel.Visible = False
+                                CustomMsg.CustomMessage = "Error Occured On Repair. " & vbCrLf & ex.Message
+                                CustomMsg.CustomText = " Error Code: MS-204"
+                                CustomMsg.ShowDialog()
+                            End Sub, Action))
         End Try
         
     End Sub
