@@ -135,7 +135,7 @@ Public Class DlgRepair
             Dim startupkey As RegistryKey = Registry.LocalMachine.OpenSubKey("SYSTEM\CurrentControlSet\Control\StorageDevicePolicies", False)
             If startupkey Is Nothing Then
                 startupkey = Registry.LocalMachine.OpenSubKey("SYSTEM\CurrentControlSet\Control", True)
-                startupkey.CreateSubKey("StorageDevicePolicies")
+                startupkey.CreateSubKey("StorageDevicePolicies").Close()
             End If
             Dim startupkey2 As RegistryKey = Registry.LocalMachine.OpenSubKey("SYSTEM\CurrentControlSet\Control\StorageDevicePolicies", True)
             If startupkey2 IsNot Nothing Then
@@ -145,8 +145,8 @@ Public Class DlgRepair
                 Readbacksuccess = True
             End If
             Try
-                If startupkey Is Nothing Then startupkey = Nothing
-                If startupkey2 IsNot Nothing Then startupkey2 = Nothing
+                If startupkey IsNot Nothing Then startupkey.Close()
+                If startupkey2 IsNot Nothing Then startupkey2.Close()
             Catch ex As Exception
 
             End Try
