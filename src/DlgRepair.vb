@@ -262,14 +262,14 @@ Public Class DlgRepair
                     File.Delete("Y:\Test_File.txt")
                 End If
                 File.Create(strFPath2).Dispose()
-                Dim fmsw2 As New StreamWriter(strFPath2, True)
-                fmsw2.WriteLine("This is a Test File created by NorleVo")
-                fmsw2.WriteLine(" ")
-                fmsw2.WriteLine("Please Donate a Coffee to me if you want to.")
-                fmsw2.WriteLine("I am not funded at all, by donating a coffee it will help me to continue to supply everyone with free software like this. :)")
-                fmsw2.WriteLine(" ")
-                fmsw2.WriteLine("Thank you for using my software, visit me at www.norlevo.example for more applications like this.")
-                fmsw2.Close()
+                Using fmsw2 As New StreamWriter(strFPath2, True)
+                    fmsw2.WriteLine("This is a Test File created by NorleVo")
+                    fmsw2.WriteLine(" ")
+                    fmsw2.WriteLine("Please Donate a Coffee to me if you want to.")
+                    fmsw2.WriteLine("I am not funded at all, by donating a coffee it will help me to continue to supply everyone with free software like this. :)")
+                    fmsw2.WriteLine(" ")
+                    fmsw2.WriteLine("Thank you for using my software, visit me at www.norlevo.example for more applications like this.")
+                End Using
 
                 Dim strL As String = ""
                 Using fileIn As New StreamReader("Y:\Test_File.txt", True)
