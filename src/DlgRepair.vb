@@ -210,7 +210,7 @@ Public Class DlgRepair
         End Try
     End Sub
 #Region "My BackGround Worker"
-    Private Sub BackgroundWorker1_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles bgWorkerDiskRepair.DoWork
+    Private Sub bgWorkerDiskRepair_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles bgWorkerDiskRepair.DoWork
         BackGroundWorkerProcesses()
         ' Cancellation is checked only after the whole run has finished, so CancelAsync cannot
         ' stop diskpart midway.
@@ -218,13 +218,13 @@ Public Class DlgRepair
             e.Cancel = True
         End If
     End Sub
-    Private Sub BackgroundWorker1_ProgressChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs) Handles bgWorkerDiskRepair.ProgressChanged
+    Private Sub bgWorkerDiskRepair_ProgressChanged(ByVal sender As Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs) Handles bgWorkerDiskRepair.ProgressChanged
         Try
             Me.Invoke(CType(Sub() ProgressUpdate(e.ProgressPercentage.ToString()), Action))
         Catch ex As Exception
         End Try
     End Sub
-    Private Sub BackgroundWorker1_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgWorkerDiskRepair.RunWorkerCompleted
+    Private Sub bgWorkerDiskRepair_RunWorkerCompleted(ByVal sender As Object, ByVal e As System.ComponentModel.RunWorkerCompletedEventArgs) Handles bgWorkerDiskRepair.RunWorkerCompleted
         ' A cancelled run shows nothing. Only an exception raised out of DoWork reaches this
         ' message.
         If Not e.Error Is Nothing Then
@@ -365,7 +365,7 @@ Public Class DlgRepair
     ''' Delete the temporary script files
     ''' </summary>
     ''' <remarks></remarks>
-    Private Sub _DisposeObjects() Handles Me.FormClosing
+    Private Sub DeleteScriptFiles() Handles Me.FormClosing
 
         'Remove the temporary diskpart script files:
         Try
@@ -400,18 +400,18 @@ Public Class DlgRepair
     ''' The form has no border, so dragging its surface is the only way to move it. mousex and
     ''' mousey hold the cursor offset from the top-left corner.
     ''' </summary>
-    Private Sub imgLogo_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
+    Private Sub DlgRepair_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseDown
         drag = True
         mousex = Windows.Forms.Cursor.Position.X - Me.Left
         mousey = Windows.Forms.Cursor.Position.Y - Me.Top
     End Sub
-    Private Sub imgLogo_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseMove
+    Private Sub DlgRepair_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseMove
         If drag Then
             Me.Top = Windows.Forms.Cursor.Position.Y - mousey
             Me.Left = Windows.Forms.Cursor.Position.X - mousex
         End If
     End Sub
-    Private Sub imgLogo_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseUp
+    Private Sub DlgRepair_MouseUp(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles MyBase.MouseUp
         drag = False
     End Sub
 #End Region
