@@ -27,7 +27,7 @@ Partial Class DlgRepair
         Me.lblMessage = New System.Windows.Forms.Label
         Me.lblNote = New System.Windows.Forms.Label
         Me.progressBar = New System.Windows.Forms.ProgressBar
-        Me.lblPersCompleted = New System.Windows.Forms.Label
+        Me.lblPercentCompleted = New System.Windows.Forms.Label
         Me.bgWorkerDiskRepair = New System.ComponentModel.BackgroundWorker
         Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
         Me.imgSucceeded = New System.Windows.Forms.PictureBox
@@ -69,14 +69,14 @@ Partial Class DlgRepair
         Me.progressBar.Size = New System.Drawing.Size(178, 23)
         Me.progressBar.TabIndex = 2
         '
-        'lblPersCompleted
+        'lblPercentCompleted
         '
-        Me.lblPersCompleted.AutoSize = True
-        Me.lblPersCompleted.Location = New System.Drawing.Point(297, 35)
-        Me.lblPersCompleted.Name = "lblPersCompleted"
-        Me.lblPersCompleted.Size = New System.Drawing.Size(80, 13)
-        Me.lblPersCompleted.TabIndex = 3
-        Me.lblPersCompleted.Text = "  0% Completed"
+        Me.lblPercentCompleted.AutoSize = True
+        Me.lblPercentCompleted.Location = New System.Drawing.Point(297, 35)
+        Me.lblPercentCompleted.Name = "lblPercentCompleted"
+        Me.lblPercentCompleted.Size = New System.Drawing.Size(80, 13)
+        Me.lblPercentCompleted.TabIndex = 3
+        Me.lblPercentCompleted.Text = "  0% Completed"
         '
         'bgWorkerDiskRepair
         '
@@ -155,7 +155,7 @@ Partial Class DlgRepair
         Me.Controls.Add(Me.imgRed)
         Me.Controls.Add(Me.imgBlue)
         Me.Controls.Add(Me.imgGreen)
-        Me.Controls.Add(Me.lblPersCompleted)
+        Me.Controls.Add(Me.lblPercentCompleted)
         Me.Controls.Add(Me.progressBar)
         Me.Controls.Add(Me.lblNote)
         Me.Controls.Add(Me.lblMessage)
@@ -179,7 +179,7 @@ Partial Class DlgRepair
     Friend WithEvents lblMessage As System.Windows.Forms.Label
     Friend WithEvents lblNote As System.Windows.Forms.Label
     Friend WithEvents progressBar As System.Windows.Forms.ProgressBar
-    Friend WithEvents lblPersCompleted As System.Windows.Forms.Label
+    Friend WithEvents lblPercentCompleted As System.Windows.Forms.Label
     Friend WithEvents imgGreen As System.Windows.Forms.PictureBox
     Friend WithEvents imgBlue As System.Windows.Forms.PictureBox
     Friend WithEvents imgRed As System.Windows.Forms.PictureBox

@@ -5,8 +5,8 @@ Public Class DlgRepair
     Private _SelectedDiskNumber As String = ""
     Private _TestDevice As Boolean = False
     Public _Tested As Boolean = False
-    Private TimerInterval As Integer = 0
-    Private TestInterval As Integer = -1
+    Private TimerTicks As Integer = 0
+    Private StepTicks As Integer = -1
 
 #Region "Form Control"
 
@@ -59,22 +59,22 @@ Public Class DlgRepair
                 ' The stream from File.Create is closed at once so that the StreamWriter can open
                 ' the same file. Appending to the empty file gives the same result as overwriting.
                 File.Create(strFPath).Dispose()
-                Dim fmsw As New StreamWriter(strFPath, True)
-                fmsw.WriteLine("select disk " & _SelectedDiskNumber)
-                fmsw.WriteLine("attributes disk clear readonly")
-                fmsw.WriteLine("clean")
-                fmsw.WriteLine("create partition primary")
-                fmsw.WriteLine("select partition 1")
-                fmsw.WriteLine("format FS=EXFAT Quick")
+                Dim scriptWriter As New StreamWriter(strFPath, True)
+                scriptWriter.WriteLine("select disk " & _SelectedDiskNumber)
+                scriptWriter.WriteLine("attributes disk clear readonly")
+                scriptWriter.WriteLine("clean")
+                scriptWriter.WriteLine("create partition primary")
+                scriptWriter.WriteLine("select partition 1")
+                scriptWriter.WriteLine("format FS=EXFAT Quick")
                 ' BackGroundWorkerProcesses writes and reads its test file at Y:, so this letter
                 ' and that path must change together.
-                fmsw.WriteLine("assign letter Y")
+                scriptWriter.WriteLine("assign letter Y")
                 ' Only the repair script marks the new partition active.
                 If _TestDevice = False Then
-                    fmsw.WriteLine("active")
+                    scriptWriter.WriteLine("active")
                 End If
-                fmsw.WriteLine("exit")
-                fmsw.Close()
+                scriptWriter.WriteLine("exit")
+                scriptWriter.Close()
                 If _TestDevice = True Then
                     Dim strFPath2 As String = "c:\GarroViaTemp\part_Test.txt"
                     'Form delete file:
@@ -84,19 +84,19 @@ Public Class DlgRepair
                     'Create file at path:
                     Directory.CreateDirectory("c:\GarroViaTemp")
                     File.Create(strFPath2).Dispose()
-                    Dim fmsw2 As New StreamWriter(strFPath2, True)
-                    fmsw2.WriteLine("select disk " & _SelectedDiskNumber)
-                    fmsw2.WriteLine("attributes disk clear readonly")
-                    fmsw2.WriteLine("clean")
-                    fmsw2.WriteLine("create partition primary")
-                    fmsw2.WriteLine("select partition 1")
-                    fmsw2.WriteLine("format FS=NTFS Quick")
-                    fmsw2.WriteLine("assign letter Y")
+                    Dim testScriptWriter As New StreamWriter(strFPath2, True)
+                    testScriptWriter.WriteLine("select disk " & _SelectedDiskNumber)
+                    testScriptWriter.WriteLine("attributes disk clear readonly")
+                    testScriptWriter.WriteLine("clean")
+                    testScriptWriter.WriteLine("create partition primary")
+                    testScriptWriter.WriteLine("select partition 1")
+                    testScriptWriter.WriteLine("format FS=NTFS Quick")
+                    testScriptWriter.WriteLine("assign letter Y")
                     ' The test script cleans the disk again after formatting, so it leaves the
                     ' disk with no partition.
-                    fmsw2.WriteLine("clean")
-                    fmsw2.WriteLine("exit")
-                    fmsw2.Close()
+                    testScriptWriter.WriteLine("clean")
+                    testScriptWriter.WriteLine("exit")
+                    testScriptWriter.Close()
                 End If
                 bgWorkerDiskRepair.ReportProgress(30)
             Else
@@ -127,32 +127,32 @@ Public Class DlgRepair
         End Try
     End Sub
     Public Function SetRegistryItems() As Boolean
-        Dim Readbacksuccess As Boolean = False
+        Dim writeSucceeded As Boolean = False
         Try
             ' The StorageDevicePolicies key is opened read-only first just to check that it
             ' exists. If it is missing, it is created under Control, which needs write access to
             ' HKLM.
-            Dim startupkey As RegistryKey = Registry.LocalMachine.OpenSubKey("SYSTEM\CurrentControlSet\Control\StorageDevicePolicies", False)
-            If startupkey Is Nothing Then
-                startupkey = Registry.LocalMachine.OpenSubKey("SYSTEM\CurrentControlSet\Control", True)
-                startupkey.CreateSubKey("StorageDevicePolicies").Close()
+            Dim key As RegistryKey = Registry.LocalMachine.OpenSubKey("SYSTEM\CurrentControlSet\Control\StorageDevicePolicies", False)
+            If key Is Nothing Then
+                key = Registry.LocalMachine.OpenSubKey("SYSTEM\CurrentControlSet\Control", True)
+                key.CreateSubKey("StorageDevicePolicies").Close()
             End If
-            Dim startupkey2 As RegistryKey = Registry.LocalMachine.OpenSubKey("SYSTEM\CurrentControlSet\Control\StorageDevicePolicies", True)
-            If startupkey2 IsNot Nothing Then
+            Dim policiesKey As RegistryKey = Registry.LocalMachine.OpenSubKey("SYSTEM\CurrentControlSet\Control\StorageDevicePolicies", True)
+            If policiesKey IsNot Nothing Then
                 ' The Integer 0 is stored as a DWORD. The result is True only once this write
                 ' succeeds; any exception returns False.
-                startupkey2.SetValue("WriteProtect", 0)
-                Readbacksuccess = True
+                policiesKey.SetValue("WriteProtect", 0)
+                writeSucceeded = True
             End If
             Try
-                If startupkey IsNot Nothing Then startupkey.Close()
-                If startupkey2 IsNot Nothing Then startupkey2.Close()
+                If key IsNot Nothing Then key.Close()
+                If policiesKey IsNot Nothing Then policiesKey.Close()
             Catch ex As Exception
 
             End Try
         Catch ex As Exception
         End Try
-        Return (Readbacksuccess)
+        Return (writeSucceeded)
     End Function
     ''' <summary>
     ''' Update the progress bar
@@ -204,7 +204,7 @@ Public Class DlgRepair
                 End If
                 
             End If
-            lblPersCompleted.Text = "" & PercentageComplete & "% Completed"
+            lblPercentCompleted.Text = "" & PercentageComplete & "% Completed"
             Me.Refresh()
         Catch ex As Exception
         End Try
@@ -262,13 +262,13 @@ Public Class DlgRepair
                     File.Delete("Y:\Test_File.txt")
                 End If
                 File.Create(strFPath2).Dispose()
-                Using fmsw2 As New StreamWriter(strFPath2, True)
-                    fmsw2.WriteLine("This is a Test File created by NorleVo")
-                    fmsw2.WriteLine(" ")
-                    fmsw2.WriteLine("Please Donate a Coffee to me if you want to.")
-                    fmsw2.WriteLine("I am not funded at all, by donating a coffee it will help me to continue to supply everyone with free software like this. :)")
-                    fmsw2.WriteLine(" ")
-                    fmsw2.WriteLine("Thank you for using my software, visit me at www.norlevo.example for more applications like this.")
+                Using testFileWriter As New StreamWriter(strFPath2, True)
+                    testFileWriter.WriteLine("This is a Test File created by NorleVo")
+                    testFileWriter.WriteLine(" ")
+                    testFileWriter.WriteLine("Please Donate a Coffee to me if you want to.")
+                    testFileWriter.WriteLine("I am not funded at all, by donating a coffee it will help me to continue to supply everyone with free software like this. :)")
+                    testFileWriter.WriteLine(" ")
+                    testFileWriter.WriteLine("Thank you for using my software, visit me at www.norlevo.example for more applications like this.")
                 End Using
 
                 Dim strL As String = ""
@@ -312,18 +312,18 @@ Public Class DlgRepair
     End Sub
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Try
-            ' TimerInterval is never reset, so the two-minute limit counts from the first time the
+            ' TimerTicks is never reset, so the two-minute limit counts from the first time the
             ' timer was armed.
-            If TimerInterval < 120 Then
-                TimerInterval += 1
-                TestInterval += 1
+            If TimerTicks < 120 Then
+                TimerTicks += 1
+                StepTicks += 1
                 Try
-                    ' TestInterval starts at -1, so the bar moves on ticks 7, 13, ... 115. From 80
+                    ' StepTicks starts at -1, so the bar moves on ticks 7, 13, ... 115. From 80
                     ' that is 19 steps, ending at 99, so the timer alone never reaches the success
                     ' branch at 100.
-                    If TestInterval = 6 Then
+                    If StepTicks = 6 Then
                         ProgressUpdate(CInt(progressBar.Value + 1).ToString)
-                        TestInterval = 0
+                        StepTicks = 0
                     End If
                 Catch ex As Exception
 
