@@ -26,7 +26,7 @@ Partial Class CustomMsg
         Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(CustomMsg))
         Me.lblMessage = New System.Windows.Forms.Label
         Me.PictureBox1 = New System.Windows.Forms.PictureBox
-        Me.btnOK2 = New VIBlend.WinForms.Controls.vButton
+        Me.btnOK = New VIBlend.WinForms.Controls.vButton
         Me.btnCancel = New VIBlend.WinForms.Controls.vButton
         Me.comboDriveLetter = New System.Windows.Forms.ComboBox
         Me.comboDiskNo = New System.Windows.Forms.ComboBox
@@ -57,20 +57,20 @@ Partial Class CustomMsg
         Me.PictureBox1.TabIndex = 11
         Me.PictureBox1.TabStop = False
         '
-        'btnOK2
+        'btnOK
         '
-        Me.btnOK2.AllowAnimations = True
-        Me.btnOK2.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.btnOK2.BackColor = System.Drawing.Color.Transparent
-        Me.btnOK2.Location = New System.Drawing.Point(273, 97)
-        Me.btnOK2.Name = "btnOK2"
-        Me.btnOK2.RoundedCornersMask = CType(15, Byte)
-        Me.btnOK2.ShowFocusRectangle = False
-        Me.btnOK2.Size = New System.Drawing.Size(64, 26)
-        Me.btnOK2.TabIndex = 13
-        Me.btnOK2.Text = "OK"
-        Me.btnOK2.UseVisualStyleBackColor = False
-        Me.btnOK2.VIBlendTheme = VIBlend.Utilities.VIBLEND_THEME.OFFICE2010BLACK
+        Me.btnOK.AllowAnimations = True
+        Me.btnOK.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
+        Me.btnOK.BackColor = System.Drawing.Color.Transparent
+        Me.btnOK.Location = New System.Drawing.Point(273, 97)
+        Me.btnOK.Name = "btnOK"
+        Me.btnOK.RoundedCornersMask = CType(15, Byte)
+        Me.btnOK.ShowFocusRectangle = False
+        Me.btnOK.Size = New System.Drawing.Size(64, 26)
+        Me.btnOK.TabIndex = 13
+        Me.btnOK.Text = "OK"
+        Me.btnOK.UseVisualStyleBackColor = False
+        Me.btnOK.VIBlendTheme = VIBlend.Utilities.VIBLEND_THEME.OFFICE2010BLACK
         '
         'btnCancel
         '
@@ -119,7 +119,7 @@ Partial Class CustomMsg
         Me.Controls.Add(Me.comboDiskNo)
         Me.Controls.Add(Me.comboDriveLetter)
         Me.Controls.Add(Me.btnCancel)
-        Me.Controls.Add(Me.btnOK2)
+        Me.Controls.Add(Me.btnOK)
         Me.Controls.Add(Me.PictureBox1)
         Me.Controls.Add(Me.lblMessage)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
@@ -137,7 +137,7 @@ Partial Class CustomMsg
     End Sub
     Friend WithEvents lblMessage As System.Windows.Forms.Label
     Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
-    Friend WithEvents btnOK2 As VIBlend.WinForms.Controls.vButton
+    Friend WithEvents btnOK As VIBlend.WinForms.Controls.vButton
     Friend WithEvents btnCancel As VIBlend.WinForms.Controls.vButton
     Friend WithEvents comboDriveLetter As System.Windows.Forms.ComboBox
     Friend WithEvents comboDiskNo As System.Windows.Forms.ComboBox

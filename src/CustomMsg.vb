@@ -13,7 +13,7 @@ Public Class CustomMsg
         Me.Text = CustomText
     End Sub
 
-    Private Sub btnok_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK2.Click
+    Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
         OKSelected = True
         Me.Close()
     End Sub

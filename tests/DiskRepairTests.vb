@@ -33,7 +33,7 @@ Public Class DiskRepairTests
                 Sub()
                     For Each msg As CustomMsg In Application.OpenForms.OfType(Of CustomMsg)().Where(Function(f) f.Visible).ToList()
                         shown.Add(msg.Text & "|" & msg.lblMessage.Text)
-                        If pressOK Then msg.btnOK2.PerformClick() Else msg.btnCancel.PerformClick()
+                        If pressOK Then msg.btnOK.PerformClick() Else msg.btnCancel.PerformClick()
                     Next
                 End Sub
             ticker.Start()
