@@ -52,7 +52,7 @@ Public Class DlgRepair
                 Dim strFPath As String = "c:\GarroViaTemp\part.txt"
                 'Form delete file:
                 If File.Exists(strFPath) Then
-                    File.Delete("c:\GarroViaTemp\part.txt")
+                    File.Delete(strFPath)
                 End If
                 'Create file at path:
                 Directory.CreateDirectory("c:\GarroViaTemp")
@@ -79,7 +79,7 @@ Public Class DlgRepair
                     Dim strFPath2 As String = "c:\GarroViaTemp\part_Test.txt"
                     'Form delete file:
                     If File.Exists(strFPath2) Then
-                        File.Delete("c:\GarroViaTemp\part_Test.txt")
+                        File.Delete(strFPath2)
                     End If
                     'Create file at path:
                     Directory.CreateDirectory("c:\GarroViaTemp")
@@ -152,7 +152,7 @@ Public Class DlgRepair
             End Try
         Catch ex As Exception
         End Try
-        Return (writeSucceeded)
+        Return writeSucceeded
     End Function
     ''' <summary>
     ''' Update the progress bar
@@ -204,7 +204,7 @@ Public Class DlgRepair
                 End If
                 
             End If
-            lblPercentCompleted.Text = "" & PercentageComplete & "% Completed"
+            lblPercentCompleted.Text = PercentageComplete & "% Completed"
             Me.Refresh()
         Catch ex As Exception
         End Try
@@ -259,7 +259,7 @@ Public Class DlgRepair
                 Dim strFPath2 As String = "Y:\Test_File.txt"
                 'Form delete file:
                 If File.Exists(strFPath2) Then
-                    File.Delete("Y:\Test_File.txt")
+                    File.Delete(strFPath2)
                 End If
                 File.Create(strFPath2).Dispose()
                 Using testFileWriter As New StreamWriter(strFPath2, True)
@@ -272,7 +272,7 @@ Public Class DlgRepair
                 End Using
 
                 Dim strL As String = ""
-                Using fileIn As New StreamReader("Y:\Test_File.txt", True)
+                Using fileIn As New StreamReader(strFPath2, True)
                     ' Success depends on reading back the last line written. Any write or read
                     ' error is swallowed by the inner Catch, so 100 is never reported and the
                     ' timer ends in failure.
@@ -287,7 +287,6 @@ Public Class DlgRepair
                         End If
                     End While
                 End Using
-                strL = Nothing
 
 
             Catch ex As Exception
@@ -322,7 +321,7 @@ Public Class DlgRepair
                     ' that is 19 steps, ending at 99, so the timer alone never reaches the success
                     ' branch at 100.
                     If StepTicks = 6 Then
-                        ProgressUpdate(CInt(progressBar.Value + 1).ToString)
+                        ProgressUpdate((progressBar.Value + 1).ToString)
                         StepTicks = 0
                     End If
                 Catch ex As Exception
@@ -330,9 +329,9 @@ Public Class DlgRepair
                 End Try
             Else
                 If _TestDevice = True Then
-                    ' The string is converted to Integer on assignment. Setting the bar directly,
-                    ' rather than through ProgressUpdate, keeps the success branch from running.
-                    progressBar.Value = "100"
+                    ' Setting the bar directly, rather than through ProgressUpdate, keeps the success
+                    ' branch from running.
+                    progressBar.Value = 100
                     Me.Refresh()
                     Timer1.Enabled = False
                     lblMessage.Text = "Compatibility Test Failed!"
@@ -342,7 +341,7 @@ Public Class DlgRepair
                     btnClose.Visible = True
                     My.Computer.Audio.PlaySystemSound(System.Media.SystemSounds.Asterisk)
                 Else
-                    progressBar.Value = "100"
+                    progressBar.Value = 100
                     Me.Refresh()
                     Timer1.Enabled = False
                     lblMessage.Text = "Disk Repair Failed!"
@@ -372,12 +371,12 @@ Public Class DlgRepair
             Dim strFPath As String = "c:\GarroViaTemp\part.txt"
             'Form delete file:
             If File.Exists(strFPath) Then
-                File.Delete("c:\GarroViaTemp\part.txt")
+                File.Delete(strFPath)
             End If
             Dim strFPath2 As String = "c:\GarroViaTemp\part_Test.txt"
             'Form delete file:
             If File.Exists(strFPath2) Then
-                File.Delete("c:\GarroViaTemp\part_Test.txt")
+                File.Delete(strFPath2)
             End If
         Catch ex As Exception
         End Try
